@@ -1,5 +1,5 @@
 using System;
-using Corel.Interop.VGCore;
+using VGCore;
 
 namespace CytaZo.Tech.Cdr.Sdk {
     public class ShapeRangeUtils {

@@ -5,6 +5,7 @@ cd "$(dirname "$0")/.."
 case "${1:-}" in
     test)
         dotnet build QuasaVia.sln -nologo -v:q
+        dotnet test QuasaVia.sln --no-build
         ;;
     *)
         echo "usage: bash stubs/run.sh test" >&2

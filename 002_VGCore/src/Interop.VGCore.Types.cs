@@ -238,23 +238,26 @@ namespace VGCore
     public interface TraceSettings { }
     public interface TransformMatrix { }
     public interface Vector { }
-    public enum cdrColorType { cdrColorMixed }
+    public enum cdrAlignment { }
+    public enum cdrAntiAliasingType { }
+    public enum cdrColorType { cdrColorCMYK, cdrColorMixed, cdrColorRGB }
     public enum cdrCompressionType { cdrCompressionNone }
     public enum cdrDitherType { cdrDitherNone }
     public enum cdrEdgeType { }
     public enum cdrEllipseType { }
     public enum cdrEnvelopeCopyMode { cdrEnvelopeCenter }
     public enum cdrEnvelopeMode { cdrEnvelopePutty }
-    public enum cdrExportRange { }
+    public enum cdrExportRange { cdrCurrentPage, cdrSelection }
     public enum cdrExtrudeLightPosition { }
     public enum cdrFeatherType { }
     public enum cdrFileVersion { }
-    public enum cdrFilter { }
+    public enum cdrFilter { cdrHPGL, cdrPNG }
     public enum cdrFittedOrientation { }
     public enum cdrFittedPlacement { }
     public enum cdrFittedQuadrant { }
     public enum cdrFittedVertPlacement { }
     public enum cdrFlipAxes { }
+    public enum cdrFontLine { }
     public enum cdrFountainFillBlendType { }
     public enum cdrHalftoneType { cdrHalftoneSquare }
     public enum cdrImagePaletteType { }
@@ -281,7 +284,7 @@ namespace VGCore
     public enum cdrReferencePoint { }
     public enum cdrRenderType { }
     public enum cdrSegmentOffsetType { cdrRelativeSegmentOffset }
-    public enum cdrShapeType { cdrNoShape }
+    public enum cdrShapeType { cdrCurveShape, cdrEllipseShape, cdrGroupShape, cdrNoShape, cdrRectangleShape, cdrTextShape }
     public enum cdrTextChangeCase { }
     public enum cdrTextCharSet { cdrCharSetMixed }
     public enum cdrTextIndentLevelStyle { }
@@ -292,6 +295,6 @@ namespace VGCore
     public enum cdrTileOffsetType { }
     public enum cdrTraceType { }
     public enum cdrTriState { cdrUndefined }
-    public enum cdrUnit { }
+    public enum cdrUnit { cdrMillimeter }
     public enum cdrVerticalAlignment { }
 }

@@ -238,8 +238,8 @@ namespace VGCore
     public interface TraceSettings { }
     public interface TransformMatrix { }
     public interface Vector { }
-    public enum cdrAlignment { }
-    public enum cdrAntiAliasingType { }
+    public enum cdrAlignment { cdrMixedAlignment }
+    public enum cdrAntiAliasingType { cdrNormalAntiAliasing, cdrSupersampling }
     public enum cdrColorType { cdrColorCMYK, cdrColorMixed, cdrColorRGB }
     public enum cdrCompressionType { cdrCompressionNone }
     public enum cdrDitherType { cdrDitherNone }
@@ -247,21 +247,21 @@ namespace VGCore
     public enum cdrEllipseType { }
     public enum cdrEnvelopeCopyMode { cdrEnvelopeCenter }
     public enum cdrEnvelopeMode { cdrEnvelopePutty }
-    public enum cdrExportRange { cdrCurrentPage, cdrSelection }
+    public enum cdrExportRange { cdrAllPages, cdrCurrentPage, cdrSelection }
     public enum cdrExtrudeLightPosition { }
     public enum cdrFeatherType { }
-    public enum cdrFileVersion { }
-    public enum cdrFilter { cdrHPGL, cdrPNG }
+    public enum cdrFileVersion { cdrVersion19 }
+    public enum cdrFilter { cdrCDR, cdrHPGL, cdrPNG }
     public enum cdrFittedOrientation { }
     public enum cdrFittedPlacement { }
     public enum cdrFittedQuadrant { }
     public enum cdrFittedVertPlacement { }
     public enum cdrFlipAxes { }
-    public enum cdrFontLine { }
+    public enum cdrFontLine { cdrMixedFontLine }
     public enum cdrFountainFillBlendType { }
     public enum cdrHalftoneType { cdrHalftoneSquare }
     public enum cdrImagePaletteType { }
-    public enum cdrImageType { }
+    public enum cdrImageType { cdrRGBColorImage }
     public enum cdrImportMode { }
     public enum cdrImportTableOutline { }
     public enum cdrImportTextFormatting { }
@@ -286,7 +286,7 @@ namespace VGCore
     public enum cdrSegmentOffsetType { cdrRelativeSegmentOffset }
     public enum cdrShapeType { cdrCurveShape, cdrEllipseShape, cdrGroupShape, cdrNoShape, cdrRectangleShape, cdrTextShape }
     public enum cdrTextChangeCase { }
-    public enum cdrTextCharSet { cdrCharSetMixed }
+    public enum cdrTextCharSet { cdrCharSetDefault, cdrCharSetMixed }
     public enum cdrTextIndentLevelStyle { }
     public enum cdrTextLanguage { cdrLanguageNone }
     public enum cdrTextPropertySet { cdrTextPropertyAll }
@@ -294,7 +294,7 @@ namespace VGCore
     public enum cdrThumbnailSize { }
     public enum cdrTileOffsetType { }
     public enum cdrTraceType { }
-    public enum cdrTriState { cdrUndefined }
+    public enum cdrTriState { cdrFalse, cdrUndefined }
     public enum cdrUnit { cdrMillimeter }
     public enum cdrVerticalAlignment { }
 }

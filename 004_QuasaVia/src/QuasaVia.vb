@@ -21,11 +21,11 @@ Public Class QuasaVia
     ''' <summary>
     ''' Must end with a separator, because file names from messages are appended to it directly.
     ''' </summary>
-    Dim M_MaterialPath As String = "R:\Canvas\material\"
+    Dim M_MaterialPath As String
     ''' <summary>
     ''' Must end with a separator, because the project name is appended to it directly.
     ''' </summary>
-    Dim M_TplPath As String = "D:\QuasaVia\"
+    Dim M_TplPath As String
     Public G_RedisSub As RedisSubscriber
     Public G_Redislish As RedisSubscriber
     Public G_Publish As String = ""
@@ -42,7 +42,7 @@ Public Class QuasaVia
     ''' catch.
     ''' </summary>
     Public G_LibDoc As Document
-    Public LocalConnString As String = "server=10.8.8.212;database=lowmachinelog;charset=utf8;uid=BLWlog;pwd=<password>;port=16036"
+    Public LocalConnString As String
     Public Isdisply As Boolean = False
 
     ''' <summary>
@@ -143,7 +143,7 @@ Public Class QuasaVia
     ''' quantity text. Any failure publishes the current status under picNum and ends the job.
     ''' </summary>
     Public Sub DisposeRedisMsgNode2(node As PreviewRoomTypePanel)
-        Dim g_PanelSelectionPicPath = "R:\IIS ROOT\DORDARELLog\Web\wwwroot\PanelSelectionPic"
+        Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath
         Dim sendNode As New RedisSendNode
         sendNode.Status = 2
         sendNode.PictureNum = node.picNum
@@ -591,7 +591,7 @@ Public Class QuasaVia
         sendnode.Process = node.Process
         sendnode.Guid = node.Guid
         ' This root also ends with a separator, so TargetPath becomes root\project\yyyyMMdd.
-        Dim g_PanelSelectionPicPath = "D:\DORDARELLog\Web\wwwroot\PanelSelectionPic\"
+        Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath & "\"
         If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
             sendnode.Status = 2
             sendnode.Msg = "素材库不存在!"
@@ -852,7 +852,7 @@ Public Class QuasaVia
         Dim slotList As New List(Of (Shape, Shape))
         ' This root ends with a separator, so paths are built as root followed directly by the
         ' project and are stripped back without adding one.
-        Dim g_PanelSelectionPicPath = "R:\IIS ROOT\DORDARELLog\Web\wwwroot\PanelSelectionPic\"
+        Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath & "\"
         InpotMessage1("2、检测模版素材库是否存在")
         ' Names from the message are joined to M_MaterialPath and must resolve inside it. The same
         ' check repeats for the logo, every pattern file and every material file.
@@ -1498,6 +1498,9 @@ Public Class QuasaVia
         End If
         G_Subscribe = My.Settings.G_Subscribe
         G_Publish = My.Settings.G_Publish
+        LocalConnString = My.Settings.LocalConnString
+        M_MaterialPath = My.Settings.M_MaterialPath
+        M_TplPath = My.Settings.M_TplPath
         ToolStripTextBox2.Text = G_Subscribe
         ToolStripTextBox1.Text = G_Publish
     End Sub
@@ -1709,7 +1712,7 @@ Public Class QuasaVia
         ' under root\filename, and writes catalogue rows. Shapes are recognised by the name part
         ' before the first underscore, ignoring case: Mode, Mono, Icon, Txt, TxtEn or Logo; other
         ' shapes are skipped.
-        Dim g_PanelSelectionPicPath = "R:\IIS ROOT\DORDARELLog\Web\wwwroot\PanelSelectionPic"
+        Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath
         ' 创建文件选择对话框
         Dim openFileDialog As New OpenFileDialog()
         openFileDialog.Filter = "QuasaVia Files (*.cdr)|*.cdr"

@@ -1,0 +1,78 @@
+Imports System.Windows.Forms
+Imports StackExchange.Redis
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's form as the program does (settings saved first, then shown, which runs
+''' its Load), with its folders under a fresh test folder, and talks to the real Redis.
+''' </summary>
+Public Module FormHost
+    Public ReadOnly DataRoot As String = Path.Combine(If(Environment.GetEnvironmentVariable("QUASAVIA_DATA"), Path.GetTempPath()), "tests", Guid.NewGuid().ToString("N"))
+    Public ReadOnly MaterialRoot As String = Path.Combine(DataRoot, "material") & "/"
+    Public ReadOnly PictureRoot As String = Path.Combine(DataRoot, "pictures")
+
+    Public Function StartForm(Optional subscribe As String = "test-jobs", Optional publish As String = "test-status") As Global.QuasaVia.QuasaVia
+        Directory.CreateDirectory(MaterialRoot)
+        Directory.CreateDirectory(PictureRoot)
+        With Global.QuasaVia.My.MySettings.Default
+            .G_Subscribe = subscribe
+            .G_Publish = publish
+            .M_MaterialPath = MaterialRoot
+            .M_TplPath = Path.Combine(DataRoot, "tpl") & "/"
+            .g_PanelSelectionPicPath = PictureRoot
+            .Save()
+        End With
+        Dim form As New Global.QuasaVia.QuasaVia()
+        form.Show()
+        System.Windows.Forms.Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Pumps the form's messages until the condition holds; False after the timeout.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim deadline = Date.Now.AddSeconds(seconds)
+        While Date.Now < deadline
+            System.Windows.Forms.Application.DoEvents()
+            If condition() Then Return True
+            Threading.Thread.Sleep(20)
+        End While
+        Return condition()
+    End Function
+
+    ''' <summary>Runs the action and closes each message box it shows; returns the boxes' count.</summary>
+    Public Function CloseMessageBoxes(action As Action) As Integer
+        Dim count As Integer = 0
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           count += 1
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+        Return count
+    End Function
+
+    Private m_Redis As ConnectionMultiplexer
+
+    Public Function Redis() As ConnectionMultiplexer
+        If m_Redis Is Nothing Then
+            Dim options As New ConfigurationOptions With {.Password = "<redis-password>"}
+            options.EndPoints.Add("127.0.0.1", 10079)
+            m_Redis = ConnectionMultiplexer.Connect(options)
+        End If
+        Return m_Redis
+    End Function
+
+    Public Function SubscriberCount(channel As String) As Long
+        Return CLng(Redis().GetServer("127.0.0.1", 10079).Execute("PUBSUB", "NUMSUB", channel)(1))
+    End Function
+End Module

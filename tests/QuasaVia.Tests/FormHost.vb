@@ -61,6 +61,32 @@ Public Module FormHost
         Return count
     End Function
 
+    ''' <summary>Copies a library of the test data (stand-in format) into the material root.</summary>
+    Public Sub CopyLibrary(name As String, Optional folder As String = Nothing)
+        Directory.CreateDirectory(If(folder, MaterialRoot))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name), Path.Combine(If(folder, MaterialRoot), name), True)
+    End Sub
+
+    ''' <summary>Publishes a job on the form's channel and returns the status stored under its key.</summary>
+    Public Function RunJob(form As Global.QuasaVia.QuasaVia, msgType As Integer, node As Object, key As String) As Newtonsoft.Json.Linq.JObject
+        Redis().GetDatabase().KeyDelete(key)
+        Dim message = Newtonsoft.Json.JsonConvert.SerializeObject(New Global.QuasaVia.RedisMsgNode With {.MsgType = msgType, .MsgNode = node})
+        Redis().GetSubscriber().Publish(form.G_Subscribe, message)
+        Assert.True(WaitFor(Function() Redis().GetDatabase().KeyExists(key), 60), "no status under " & key)
+        Return Status(key)
+    End Function
+
+    ''' <summary>The status JSON stored under a key, with MsgNode unwrapped where there is one.</summary>
+    Public Function Status(key As String) As Newtonsoft.Json.Linq.JObject
+        Dim json = Newtonsoft.Json.Linq.JObject.Parse(Redis().GetDatabase().StringGet(key))
+        Return If(json("MsgNode"), json)
+    End Function
+
+    ''' <summary>A file that a status names relative to a root.</summary>
+    Public Function RootedPath(root As String, relative As String) As String
+        Return Path.Combine(root, relative.Replace("\", "/"))
+    End Function
+
     Private m_Redis As ConnectionMultiplexer
 
     Public Function Redis() As ConnectionMultiplexer

@@ -78,3 +78,12 @@ CREATE TABLE IF NOT EXISTS `Cdr_library`.`tbl_iconlibrary` (
     `NameCN` VARCHAR(255),
     `NameEn` VARCHAR(255)
 );
+
+-- The upload writes an icon's place as Shapenumber "page_layer_shape" and its file as FID; the
+-- look-up (Gettbl_iconlibrary) reads Version, PageNumber, LayerNumber and Shapenumber. The row
+-- takes its file's version and its place in three parts as it is written.
+CREATE TRIGGER IF NOT EXISTS `Cdr_library`.`tbl_iconlibrary_place` BEFORE INSERT ON `Cdr_library`.`tbl_iconlibrary` FOR EACH ROW
+    SET NEW.`Version` = (SELECT `Version` FROM `Cdr_library`.`tbl_cdr_file` WHERE `ID` = NEW.`FID`),
+        NEW.`PageNumber` = SUBSTRING_INDEX(NEW.`Shapenumber`, '_', 1),
+        NEW.`LayerNumber` = SUBSTRING_INDEX(SUBSTRING_INDEX(NEW.`Shapenumber`, '_', 2), '_', -1),
+        NEW.`Shapenumber` = SUBSTRING_INDEX(NEW.`Shapenumber`, '_', -1);

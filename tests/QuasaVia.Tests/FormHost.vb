@@ -87,6 +87,27 @@ Public Module FormHost
         Return Path.Combine(root, relative.Replace("\", "/"))
     End Function
 
+    ''' <summary>
+    ''' Runs the action and stands in for the person at the file dialog that it opens: types the
+    ''' path into the dialog's file name box and presses Open.
+    ''' </summary>
+    Public Sub ChooseFile(fileName As String, action As Action)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                                   If dialog Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() = GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+    End Sub
+
     Private m_Redis As ConnectionMultiplexer
 
     Public Function Redis() As ConnectionMultiplexer

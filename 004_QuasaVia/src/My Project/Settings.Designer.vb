@@ -10,6 +10,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting that still holds its default as empty, which then hides the default:
+        ' every value is set to itself before it is saved.
+        Public Overrides Sub Save()
+            For Each setting As Global.System.Configuration.SettingsProperty In Properties
+                Me(setting.Name) = Me(setting.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property THigh() As Integer
             Get

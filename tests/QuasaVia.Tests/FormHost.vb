@@ -43,13 +43,19 @@ Public Module FormHost
     ''' <summary>Runs the action and closes each message box it shows; returns the boxes' count.</summary>
     Public Function CloseMessageBoxes(action As Action) As Integer
         Dim count As Integer = 0
+        WhileOpen("MessageBoxForm", action, Sub(box)
+                                                count += 1
+                                                box.Close()
+                                            End Sub)
+        Return count
+    End Function
+
+    ''' <summary>Runs the action; each form of that type that it opens is handed to the handler.</summary>
+    Private Sub WhileOpen(formType As String, action As Action, handler As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           count += 1
-                                           f.Close()
-                                       End If
+                                   For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Name = formType).ToList()
+                                       handler(f)
                                    Next
                                End Sub
         timer.Start()
@@ -58,8 +64,7 @@ Public Module FormHost
         Finally
             timer.Stop()
         End Try
-        Return count
-    End Function
+    End Sub
 
     ''' <summary>Copies a library of the test data (stand-in format) into the material root.</summary>
     Public Sub CopyLibrary(name As String, Optional folder As String = Nothing)
@@ -92,20 +97,10 @@ Public Module FormHost
     ''' path into the dialog's file name box and presses Open.
     ''' </summary>
     Public Sub ChooseFile(fileName As String, action As Action)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                                   If dialog Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() = GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
+        WhileOpen("DialogForm", action, Sub(dialog)
+                                            dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() = GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                            dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                        End Sub)
     End Sub
 
     Private m_Redis As ConnectionMultiplexer

@@ -1,9 +1,5 @@
 ''' <summary>保存设置, 清空, 显示步骤, closing the window, and the log file.</summary>
 Public Class ToolbarTests
-    Private Shared Function Lines(form As Global.QuasaVia.QuasaVia) As String()
-        Return form.RichTextBox1.Lines
-    End Function
-
     <Fact>
     Public Sub SaveSettingsMovesTheSubscriptionAndThePublishChannel()
         Dim oldChannel = "old-" & Guid.NewGuid().ToString("N"), newChannel = "new-" & Guid.NewGuid().ToString("N")

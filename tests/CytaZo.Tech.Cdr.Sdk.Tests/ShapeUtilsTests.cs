@@ -13,7 +13,9 @@ public class ShapeUtilsTests
             { ""name"": ""Middle"", ""width"": 50, ""height"": 30 },
             { ""name"": ""Small"", ""width"": 40, ""height"": 20 },
             { ""name"": ""Big"", ""width"": 80, ""height"": 60 } ] } ] } ] }");
-        return new QuasaVia.Application().OpenDocument(path).ActiveLayer.Shapes.All();
+        var shapes = new QuasaVia.Application().OpenDocument(path).ActiveLayer.Shapes.All();
+        File.Delete(path);
+        return shapes;
     }
 
     [Fact]

@@ -13,6 +13,11 @@ class Example
         var shapes = document.ActiveLayer.Shapes.All();
 
         var biggest = (QuasaVia.Shape)ShapeRangeUtils.FindBiggestShape(shapes);
+        if (biggest == null)
+        {
+            Console.WriteLine("The document has no shape.");
+            return;
+        }
         Console.WriteLine($"Biggest: {biggest.Name} ({biggest.SizeWidth} x {biggest.SizeHeight})");
 
         var smallest = shapes[shapes.Count];

@@ -7,6 +7,8 @@ Public Class StartTests
             Assert.StartsWith("QuasaVia_", form.Text)
             Assert.NotNull(form.APP)
             Assert.Equal("start-status", form.G_Publish)
+            Assert.InRange(form.ToolStripTextBox1.Width, 100, Integer.MaxValue)
+            Assert.InRange(form.ToolStripTextBox2.Width, 100, Integer.MaxValue)
             Assert.True(WaitFor(Function() SubscriberCount(channel) = 1))
             Assert.True(form.G_Redislish.IsConnected())
         Finally

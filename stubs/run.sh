@@ -13,11 +13,13 @@ export MONO_IOMAP=all
 
 start_display() {
     if [ -z "${DISPLAY:-}" ]; then
-        local n=57
-        while [ -e /tmp/.X11-unix/X$n ] || [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
-        Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
-        export DISPLAY=:$n
-        for _ in $(seq 50); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.1; done
+        # Xvfb picks the first display number it can listen on and writes it to fd 3 once ready.
+        local out
+        out=$(mktemp -d)
+        Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$out/display" 2>"$out/xvfb.log" &
+        for _ in $(seq 100); do [ -s "$out/display" ] && break; sleep 0.1; done
+        [ -s "$out/display" ] || { cat "$out/xvfb.log" >&2; exit 1; }
+        export DISPLAY=:$(head -n 1 "$out/display")
     fi
 }
 

@@ -38,8 +38,8 @@ Public Class QuasaVia
     ''' </summary>
     Public APP As Object
     ''' <summary>
-    ''' Holds the library document opened last. Handlers close it at the end of a job and in their
-    ''' catch.
+    ''' Holds the library document opened last. Handlers close it at the end of a job, at each early
+    ''' return and in their catch; HandleNodeInformation3 also closes it before opening the next.
     ''' </summary>
     Public G_LibDoc As Document
     Public LocalConnString As String
@@ -52,7 +52,7 @@ Public Class QuasaVia
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Text = "QuasaVia_" & System.Windows.Forms.Application.ProductVersion
-        M_RedisQueue = New Queue
+        M_RedisQueue = Queue.Synchronized(New Queue)
         M_EventThread = New Threading.Thread(AddressOf EventThread)
         M_EventThread.Start()
 
@@ -80,16 +80,24 @@ Public Class QuasaVia
             If M_RedisQueue.Count > 0 Then
                 Dim Msg As RedisMsgNode = M_RedisQueue.Dequeue()
                 If Msg Is Nothing Then Continue While
-                If Msg.MsgType = 1 Then
-                    Dim OptNode
-                    ' MsgNode is turned back into JSON text and parsed again as the type that
-                    ' MsgType names.
-                    OptNode = JsonConvert.DeserializeObject(Of RedisInfoNode)(Msg.MsgNode.ToString())
-                    DisposeRedisMsgNode1(OptNode)
-                ElseIf Msg.MsgType = 2 Then
-                    Dim OptNode = JsonConvert.DeserializeObject(Of PreviewRoomTypePanel)(Msg.MsgNode.ToString())
-                    DisposeRedisMsgNode2(OptNode)
-                End If
+                Try
+                    If Msg.MsgType = 1 Then
+                        Dim OptNode
+                        ' MsgNode is turned back into JSON text and parsed again as the type that
+                        ' MsgType names.
+                        OptNode = JsonConvert.DeserializeObject(Of RedisInfoNode)(Msg.MsgNode.ToString())
+                        DisposeRedisMsgNode1(OptNode)
+                    ElseIf Msg.MsgType = 2 Then
+                        Dim OptNode = JsonConvert.DeserializeObject(Of PreviewRoomTypePanel)(Msg.MsgNode.ToString())
+                        DisposeRedisMsgNode2(OptNode)
+                    End If
+                Catch ex As Exception
+                    ' A node that cannot be read is logged and dropped, and the worker goes on.
+                    Dim erlog As LogNode
+                    erlog = New LogNode($"【序列化失败】{ex.Message}", 2, 4)
+                    erlog.SetLogColor(System.Drawing.Color.Red)
+                    G_Log.AddLogNode(erlog)
+                End Try
             End If
             Thread.Sleep(10) ' 每隔 10 毫秒检查一次队列
         End While
@@ -150,11 +158,13 @@ Public Class QuasaVia
         Dim Msg As New RedisMsgNode
         Msg.MsgType = 2
         Msg.MsgNode = sendNode
+        ' Declared here so that every early exit and the catch can close what is still open.
+        Dim LibDoc As Document = Nothing
+        Dim p_doc As Document = Nothing
         Try
             InpotMessage1("1、文档初始化")
             Dim log1 As LogNode = New LogNode("生成酒店房间面板预览文档！", 1, 4)
             G_Log.AddLogNode(log1)
-            Dim LibDoc As Document
             Try
                 LibDoc = APP.CreateDocument()
                 LibDoc.Unit = cdrUnit.cdrMillimeter ' 设置度量单位为毫米
@@ -245,6 +255,7 @@ Public Class QuasaVia
                         log = New LogNode(String.Format("生成酒店房间面板预览文档失败：{0}", sendNode.Msg), 2, 4)
                         log.SetLogColor(System.Drawing.Color.Red)
                         G_Log.AddLogNode(log)
+                        LibDoc.Close()
                         Exit Sub
                     End If
 
@@ -253,7 +264,7 @@ Public Class QuasaVia
                     sendNode.Msg = String.Format("拷贝文件{0}{1}{2}中的面板图像失败!!", vbCrLf, PanelFilePath, vbCrLf)
 
                     ' 打开cdr文件
-                    Dim p_doc As Document = APP.OpenDocument(PanelFilePath, False)
+                    p_doc = APP.OpenDocument(PanelFilePath, False)
 
                     ' 复制图像到目标文档中
                     If p_doc.Pages.Count > 0 AndAlso p_doc.Pages(1).ActiveLayer.Shapes.Count > 0 Then
@@ -339,12 +350,15 @@ Public Class QuasaVia
                         log = New LogNode(String.Format("生成酒店房间面板预览文档失败：{0}", sendNode.Msg), 2, 4)
                         log.SetLogColor(System.Drawing.Color.Red)
                         G_Log.AddLogNode(log)
+                        p_doc.Close()
+                        LibDoc.Close()
                         Exit Sub
                     End If
 
                     ' 关闭当前 cdr 文件
                     InpotMessage1("关闭CDR文件")
                     p_doc.Close()
+                    p_doc = Nothing
 
                 Next
 
@@ -394,6 +408,8 @@ Public Class QuasaVia
 
             ' 异常处理
             RedisPublishMessage1(sendNode.PictureNum, JsonConvert.SerializeObject(Msg))
+            If Not IsNothing(p_doc) Then p_doc.Close()
+            If Not IsNothing(LibDoc) Then LibDoc.Close()
             Dim log As LogNode = New LogNode(String.Format("生成酒店房间面板预览文档失败：{0}", ex.Message), 2, 4)
             log.SetLogColor(System.Drawing.Color.Red)
             G_Log.AddLogNode(log)
@@ -453,6 +469,7 @@ Public Class QuasaVia
                 log = New LogNode("未找到模板信息！！", 2, 4)
                 log.SetLogColor(System.Drawing.Color.Red)
                 G_Log.AddLogNode(log)
+                G_LibDoc.Close()
                 Return False
             End If
             Dim slotList As New List(Of (Shape, Shape))
@@ -633,6 +650,7 @@ Public Class QuasaVia
                 log = New LogNode("未找到模板信息！！", 2, 4)
                 log.SetLogColor(System.Drawing.Color.Red)
                 G_Log.AddLogNode(log)
+                CloseJobDocuments(TempDoc)
                 Return False
             End If
             shapeCopy(shape)
@@ -675,6 +693,7 @@ Public Class QuasaVia
                                 log = New LogNode("生成文本图像失败！", 2, 4)
                                 log.SetLogColor(System.Drawing.Color.Red)
                                 G_Log.AddLogNode(log)
+                                CloseJobDocuments(TempDoc)
                                 Return False
                             End If
                             txtshap.Name = txtshap.Name & "_" & p.IndexNumber & "_" & location.IndexNumber
@@ -700,6 +719,7 @@ Public Class QuasaVia
                             log = New LogNode("生成文本图像失败!", 2, 4)
                             log.SetLogColor(System.Drawing.Color.Red)
                             G_Log.AddLogNode(log)
+                            CloseJobDocuments(TempDoc)
                             Return False
                         End If
                     Else
@@ -777,6 +797,8 @@ Public Class QuasaVia
                     TempDoc.SaveAs(TargetPath, Options)
                     sendnode.CdrPath = TargetPath.Replace(g_PanelSelectionPicPath, "")
                 Case Else
+                    APP.EventsEnabled = True
+                    APP.Optimization = False
                     TempDoc.Close()
                     G_LibDoc.Close()
                     sendnode.Status = 9
@@ -820,6 +842,16 @@ Public Class QuasaVia
         End Try
 
     End Function
+    ''' <summary>
+    ''' Ends a panel image job that stops early: events and screen updating go back on, and the new
+    ''' document and the library document opened last are closed.
+    ''' </summary>
+    Private Sub CloseJobDocuments(TempDoc As Document)
+        APP.EventsEnabled = True
+        APP.Optimization = False
+        TempDoc.Close()
+        G_LibDoc.Close()
+    End Sub
     Public Sub InpotMessage1(PictureNum As String)
         ' Step trace lines are logged only while Isdisply is on; ToolStripButton2 toggles it.
         If Isdisply = False Then Exit Sub
@@ -883,7 +915,7 @@ Public Class QuasaVia
                 TempDoc = APP.CreateDocument()
             End Try
             ' Events and screen updating are off while the image is built. They are switched back
-            ' on before saving and in the catch.
+            ' on before saving, at each early return and in the catch.
             APP.EventsEnabled = False
             APP.Optimization = True
             '创建目标路径
@@ -909,6 +941,7 @@ Public Class QuasaVia
                 log = New LogNode("未找到模板信息！！", 2, 4)
                 log.SetLogColor(System.Drawing.Color.Red)
                 G_Log.AddLogNode(log)
+                CloseJobDocuments(TempDoc)
                 Return False
             End If
             InpotMessage1("6、开始拷贝模版图像到目标文件")
@@ -931,9 +964,11 @@ Public Class QuasaVia
                     log = New LogNode("Logo素材库不存在!", 2, 4)
                     log.SetLogColor(System.Drawing.Color.Red)
                     G_Log.AddLogNode(log)
+                    CloseJobDocuments(TempDoc)
                     Return False
                 End If
                 InpotMessage1("8、查找Logo图像")
+                G_LibDoc.Close()
                 G_LibDoc = APP.OpenDocument(TemplatePath, False)
                 ' LogoPosition is the index of the logo slot among the template copy's children.
                 ' LogoIndexNumber locates the logo in its library as page_layer_shape.
@@ -975,9 +1010,11 @@ Public Class QuasaVia
                     log = New LogNode("单体素材库不存在!", 2, 4)
                     log.SetLogColor(System.Drawing.Color.Red)
                     G_Log.AddLogNode(log)
+                    CloseJobDocuments(TempDoc)
                     Return False
                 End If
                 InpotMessage1($"打开单体所在文件{vbCrLf}{TemplatePath}")
+                G_LibDoc.Close()
                 G_LibDoc = APP.OpenDocument(TemplatePath, False)
                 InpotMessage1("开始查找单体")
                 Dim ShapeStr As String() = p.ShapeNumber.Split("_")
@@ -1014,6 +1051,7 @@ Public Class QuasaVia
                             log = New LogNode("生成文本图像失败！", 2, 4)
                             log.SetLogColor(System.Drawing.Color.Red)
                             G_Log.AddLogNode(log)
+                            CloseJobDocuments(TempDoc)
                             Return False
                         End If
                         InpotMessage1($"创建字体图像:{location.ShapeNumber} 到目标文件")
@@ -1042,10 +1080,12 @@ Public Class QuasaVia
                             log = New LogNode("图标素材库不存在!", 2, 4)
                             log.SetLogColor(System.Drawing.Color.Red)
                             G_Log.AddLogNode(log)
+                            CloseJobDocuments(TempDoc)
                             Return False
                         End If
                         ' 打开素材库
                         InpotMessage1($"打开素材库文件:{TemplatePath} ")
+                        G_LibDoc.Close()
                         G_LibDoc = APP.OpenDocument(TemplatePath, False)
                         InpotMessage1($"开始查找素材 ")
                         Dim MaterialSlot As Shape = PatternShape.Shapes(CInt(location.IndexNumber))
@@ -1330,12 +1370,14 @@ Public Class QuasaVia
 
         Return newTextShape
     End Function
-    Public Sub shapeCopy(shp As Shape)
-        ' Calls itself after every failed Copy, so it returns only once a copy has gone through.
+    Public Sub shapeCopy(shp As Shape, Optional tries As Integer = 10)
+        ' Calls itself after a failed Copy, up to tries attempts in all; the last failure goes to
+        ' the caller.
         Try
             shp.Copy()
         Catch ex As Exception
-            shapeCopy(shp)
+            If tries <= 1 Then Throw
+            shapeCopy(shp, tries - 1)
         End Try
 
     End Sub
@@ -1410,13 +1452,13 @@ Public Class QuasaVia
 
         Dim CenterX As Double = cX / 2
         Dim CenterY As Double = cY / 2
-        nshape.SetPosition(CenterX - nshape.SizeWidth / 2, cY - nshape.SizeHeight / 2)
+        nshape.SetPosition(CenterX - nshape.SizeWidth / 2, CenterY - nshape.SizeHeight / 2)
 
     End Sub
     Public Function ReplaceTheCorrespondingImage(TemplateName As String, iconnameA As String, iconnameB As String, destLayer As Layer) As Boolean
         ' Looks for child iconnameA inside the top-level group named TemplateName, and for the
-        ' top-level shape iconnameB. It then centres B on A and deletes A. Returns False when A is
-        ' missing, and True with nothing changed when only B is missing.
+        ' top-level shape iconnameB. It then centres B on A, deletes A and returns True. Returns
+        ' False when A is missing, and True with nothing changed when only B is missing.
         Dim shapeA As Shape = Nothing
         Dim shapeB As Shape = Nothing
 
@@ -1444,6 +1486,7 @@ Public Class QuasaVia
             Dim TopY As Double = shapeA.TopY
             shapeB.Move(dx, dy)
             shapeA.Delete()
+            Return True
         End If
     End Function
     Public Function SetIconName(iconname As String, destLayer As Layer) As Boolean
@@ -1800,18 +1843,21 @@ Public Class QuasaVia
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     If Double.TryParse(sqllistpath(4), Patternw) = False Then
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     If Double.TryParse(sqllistpath(5), Patternh) = False Then
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     If sqllistpath(2).Equals("横向") OrElse sqllistpath(2).Equals("竖向") Then
@@ -1822,6 +1868,7 @@ Public Class QuasaVia
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     ' The database gets the path relative to the root, while the
@@ -1837,6 +1884,7 @@ Public Class QuasaVia
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     Dim oldcolor As Color = New Color()
@@ -1852,6 +1900,7 @@ Public Class QuasaVia
                                     SetImageStyle(Shape, False, oldcolor)
                                     Shape.Selected = False
                                     If autoID = 0 Then
+                                        autoID += 1
                                         Shape.Selected = True
                                         path = $"{datapath}\Mode\ShapeName.png"
                                         Dim optionsn = doc.ExportBitmap(path, cdrFilter.cdrPNG, cdrExportRange.cdrSelection, cdrImageType.cdrRGBColorImage, 0, 0, 72, 72, cdrAntiAliasingType.cdrNormalAntiAliasing, False, False, True, False, cdrCompressionType.cdrCompressionNone, Nothing, Nothing)
@@ -1877,12 +1926,14 @@ Public Class QuasaVia
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             If Double.TryParse(template(3), Patternh) = False Then
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             msglist.Add($"INSERT INTO `Cdr_library`.`tbl_trench` (`MID`,`TrenchName`,`SizeH`,`SizeW`,`IndexNum`)VALUES({modeid},'{MySqlHelper.EscapeString(t.Name.Trim)}',{Patternh},{Patternw},{trenchnumber});{vbCrLf}")
@@ -1892,12 +1943,14 @@ Public Class QuasaVia
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             If Double.TryParse(template(4), Patternh) = False Then
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             If template(2).Trim.ToLower = "l" Then
@@ -1918,6 +1971,7 @@ Public Class QuasaVia
                                         log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                         log.SetLogColor(System.Drawing.Color.Red)
                                         G_Log.AddLogNode(log)
+                                        doc.Close()
                                         Exit Sub
                                     End If
                                     Dim oldcolorPattern As Color = New Color()
@@ -1956,12 +2010,14 @@ Public Class QuasaVia
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             If Double.TryParse(Ptemp(4), Patternh) = False Then
                                                 log = New LogNode($"图像{Shape.Name}异常，上传素材失败!{vbCrLf}", 2, 4)
                                                 log.SetLogColor(System.Drawing.Color.Red)
                                                 G_Log.AddLogNode(log)
+                                                doc.Close()
                                                 Exit Sub
                                             End If
                                             Dim iconid As Integer = GetIconType(Ptemp(1).Trim)
@@ -2236,6 +2292,7 @@ Public Class QuasaVia
             ' An existing row with this FileName returns -1 before any insert.
             result = execs.ExecuteDataTable(Key, True)
             If result.Rows.Count > 0 Then
+                execs.Close()
                 Return -1
             End If
             execs.ExecuteNonQuery(tempinfordata)

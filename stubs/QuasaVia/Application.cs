@@ -21,17 +21,27 @@ namespace QuasaVia
 
         public void Refresh() { }
 
+        /// <summary>The documents created or opened and not closed yet.</summary>
+        public List<Document> Documents { get; } = new List<Document>();
+
         public Document CreateDocument()
         {
             lastDocument = new Document("Untitled");
             lastDocument.Pages.Add();
-            return lastDocument;
+            return Opened(lastDocument);
         }
 
         public Document OpenDocument(string FileName, int CodePage = 0)
         {
             lastDocument = DocumentFile.Read(FileName);
-            return lastDocument;
+            return Opened(lastDocument);
+        }
+
+        private Document Opened(Document document)
+        {
+            document.Owner = this;
+            Documents.Add(document);
+            return document;
         }
 
         /// <summary>The selection of the document created or opened last.</summary>
@@ -41,6 +51,7 @@ namespace QuasaVia
     public class Document
     {
         internal readonly List<Shape> Selection = new List<Shape>();
+        internal Application Owner;
 
         internal Document(string name)
         {
@@ -80,6 +91,7 @@ namespace QuasaVia
         public void Close()
         {
             Selection.Clear();
+            Owner?.Documents.Remove(this);
         }
 
         private List<Shape> ShapesIn(cdrExportRange range)

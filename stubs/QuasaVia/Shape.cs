@@ -82,10 +82,10 @@ namespace QuasaVia
             }
         }
 
-        /// <summary>Sets the position of the top left corner.</summary>
+        /// <summary>Sets the position of the bottom left corner.</summary>
         public void SetPosition(double PositionX, double PositionY)
         {
-            Move(PositionX - LeftX, PositionY - TopY);
+            Move(PositionX - LeftX, PositionY - (TopY - SizeHeight));
         }
 
         public void GetSize(out double Width, out double Height)

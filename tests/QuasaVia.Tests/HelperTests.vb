@@ -12,6 +12,16 @@ Public Class HelperTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ACopyThatKeepsFailingGoesToTheCaller()
+        Dim form = StartForm()
+        Try
+            Assert.Throws(Of NullReferenceException)(Sub() form.shapeCopy(Nothing))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
     ''' <summary>The sample library's page: the template group, the pattern group and four single shapes.</summary>
     Private Shared Function LibraryLayer(form As Global.QuasaVia.QuasaVia) As Global.QuasaVia.Layer
         CopyLibrary("Acme_Switch_A_V1.cdr")

@@ -51,6 +51,7 @@ Public Class RoomPreviewTests
                 Dim result = Status(node.picNum)
                 Assert.Equal(4, CInt(result("Status")))
                 Assert.Contains(file, CStr(result("Msg")))
+                Assert.Equal(0, CInt(form.APP.Documents.Count))
             Next
             Assert.True(WaitFor(Function() form.RichTextBox1.Text.Contains("生成酒店房间面板预览文档失败")))
         Finally

@@ -33,12 +33,12 @@ Public Class PanelImageTests
         CopyLibrary(Library)
         Dim form = StartForm("panel-" & Guid.NewGuid().ToString("N"))
         Try
-            Redis().GetSubscriber().Publish(form.G_Subscribe, "{""MsgType"":1}")    ' a node the job cannot read comes first
+            Redis().GetSubscriber().Publish(form.G_Subscribe, "{""MsgType"":1}")   ' a node the job cannot read comes first
             Dim node = Message(0)
             Dim result = RunJob(form, 1, node, node.PictureNum)
             Assert.Equal(1, CInt(result("Status")))
             Assert.Equal("job-1", CStr(result("Guid")))
-            Assert.Equal(0, CInt(form.APP.Documents.Count))                                   ' every library it opened is closed
+            Assert.Equal(0, CInt(form.APP.Documents.Count))                       ' every library it opened is closed
             Dim relative = CStr(result("ImagePath"))
             Assert.Matches("^Hotel\\\d{8}\\2连体_横向_white_200_100_\d{14}\.png$", relative)
             Dim png = RootedPath(PictureRoot, relative)

@@ -88,11 +88,11 @@ namespace QuasaVia
         [DispId(0x60020011)]
         public virtual extern bool FlipVerical
         {
-            // TypeLibFunc(0x40) is the FHidden flag: the type library marks this property hidden
+            // With the FHidden flag the type library marks this property hidden
             // from object browsers, but it stays callable from .NET.
-            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020011), TypeLibFunc(0x40)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020011), TypeLibFunc(TypeLibFuncFlags.FHidden)]
             get;
-            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020011), TypeLibFunc(0x40)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60020011), TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [param: In]
             set;
         }

@@ -15,7 +15,7 @@ namespace QuasaVia {
     /// happens on this side. ClassInterfaceType.None means no extra class interface is generated,
     /// so the object is reached only through the interfaces listed.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("F3150039-2C6D-4630-B100-8F6EE502AF96")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]

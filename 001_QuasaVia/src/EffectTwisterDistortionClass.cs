@@ -13,7 +13,7 @@ namespace QuasaVia {
     /// The GUID matches the EffectTwisterDistortion interface and serves as the class id, so the
     /// two attribute values move together.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("F315003A-2C6D-4630-B100-8F6EE502AF96")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]

@@ -13,7 +13,7 @@ namespace QuasaVia {
     /// Same GUID pairing as the other classes: this value and the one on EffectZipperDistortion
     /// must stay equal.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("F315003B-2C6D-4630-B100-8F6EE502AF96")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]

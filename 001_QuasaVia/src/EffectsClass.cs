@@ -15,7 +15,7 @@ namespace QuasaVia {
     /// one on the Effects interface and must change with it.
     /// </summary>
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("F3150038-2C6D-4630-B100-8F6EE502AF96")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public class EffectsClass : VGCore.IVGEffects, Effects, IEnumerable {

@@ -4,7 +4,7 @@ namespace QuasaVia {
     /// Unlike the effect and ellipse interfaces, this one also carries a TypeLibType attribute. Its members
     /// come from VGCore.ICyrofenExportFilter.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.CoClassAttribute(typeof(ExportFilterClass))]
     [System.Runtime.InteropServices.GuidAttribute("F315003E-2C6D-4630-B100-8F6EE502AF96")]
     public interface ExportFilter : VGCore.ICyrofenExportFilter {
@@ -14,7 +14,7 @@ namespace QuasaVia {
     /// The GUID matches the ExportFilter interface. As with the other classes, calls are forwarded
     /// and have no managed body.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("F315003E-2C6D-4630-B100-8F6EE502AF96")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]

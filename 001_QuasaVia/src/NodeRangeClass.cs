@@ -11,7 +11,7 @@ namespace QuasaVia {
 	/// </summary>
 	[ComImport]
 	[CoClass(typeof(NodeRangeClass))]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[Guid("f3150056-2c6d-4630-b100-8f6ee502af96")]
   public interface NodeRange : VGCore.IVGNodeRange {}
 
@@ -21,7 +21,7 @@ namespace QuasaVia {
 	/// late-bound calls are routed by it.
 	/// </summary>
 	[ComImport]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f3150056-2c6d-4630-b100-8f6ee502af96")]
 	[ClassInterface(ClassInterfaceType.None)]
 	public class NodeRangeClass : VGCore.IVGNodeRange, NodeRange, IEnumerable

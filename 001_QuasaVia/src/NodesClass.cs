@@ -10,13 +10,13 @@ namespace QuasaVia {
 	/// </summary>
 	[ComImport]
 	[CoClass(typeof(NodesClass))]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[Guid("f3150057-2c6d-4630-b100-8f6ee502af96")]
   public interface Nodes : VGCore.IVGNodes {}
 
 	[ComImport]
 	[ClassInterface(ClassInterfaceType.None)]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f3150057-2c6d-4630-b100-8f6ee502af96")]
 	public class NodesClass : VGCore.IVGNodes, Nodes, IEnumerable
   {

@@ -5,7 +5,7 @@ using System.Runtime.InteropServices.ComTypes;
 
 namespace QuasaVia {
 	[ComImport]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[Guid("f3150059-2c6d-4630-b100-8f6ee502af96")]
 	[CoClass(typeof(OLEClass))]
   public interface OLE : VGCore.IVGOLE {}
@@ -15,7 +15,7 @@ namespace QuasaVia {
 	/// through the action methods and UpdateLink.
 	/// </summary>
 	[ClassInterface(ClassInterfaceType.None)]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f3150059-2c6d-4630-b100-8f6ee502af96")]
 	[ComImport]
 	public class OLEClass : VGCore.IVGOLE, OLE

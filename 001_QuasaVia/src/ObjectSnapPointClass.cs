@@ -6,7 +6,7 @@ using System.Runtime.InteropServices.ComTypes;
 namespace QuasaVia {
 	[ComImport]
 	[Guid("f3150058-2c6d-4630-b100-8f6ee502af96")]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[CoClass(typeof(ObjectSnapPointClass))]
   public interface ObjectSnapPoint : VGCore.IVGObjectSnapPoint {}
 
@@ -14,7 +14,7 @@ namespace QuasaVia {
 	/// The wrapper carries a single read-only member, the snap point's type.
 	/// </summary>
 	[ClassInterface(ClassInterfaceType.None)]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f3150058-2c6d-4630-b100-8f6ee502af96")]
 	[ComImport]
 	public class ObjectSnapPointClass : VGCore.IVGObjectSnapPoint, ObjectSnapPoint

@@ -5,7 +5,7 @@ using System.Runtime.InteropServices.ComTypes;
 
 namespace QuasaVia {
 	[ComImport]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[CoClass(typeof(OnScreenCurveClass))]
 	[Guid("f31500bc-2c6d-4630-b100-8f6ee502af96")]
   public interface OnScreenCurve : VGCore.IVGOnScreenCurve {}
@@ -15,7 +15,7 @@ namespace QuasaVia {
 	/// with Show and removed with Hide.
 	/// </summary>
 	[ClassInterface(ClassInterfaceType.None)]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f31500bc-2c6d-4630-b100-8f6ee502af96")]
 	[ComImport]
 	public class OnScreenCurveClass : VGCore.IVGOnScreenCurve, OnScreenCurve

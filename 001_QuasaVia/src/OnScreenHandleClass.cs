@@ -5,7 +5,7 @@ using System.Runtime.InteropServices.ComTypes;
 
 namespace QuasaVia {
 	[ComImport]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[CoClass(typeof(OnScreenHandleClass))]
 	[Guid("f31500bd-2c6d-4630-b100-8f6ee502af96")]
   public interface OnScreenHandle : VGCore.IVGOnScreenHandle {}
@@ -15,7 +15,7 @@ namespace QuasaVia {
 	/// like the on-screen curve.
 	/// </summary>
 	[ClassInterface(ClassInterfaceType.None)]
-	[TypeLibType(2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("f31500bd-2c6d-4630-b100-8f6ee502af96")]
 	[ComImport]
 	public class OnScreenHandleClass : VGCore.IVGOnScreenHandle, OnScreenHandle

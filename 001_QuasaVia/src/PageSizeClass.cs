@@ -3,13 +3,13 @@ namespace QuasaVia {
     
     /// <summary>
     /// COM coclass declaration. The runtime creates the object from the CLSID in the Guid attribute
-    /// and routes every extern call to it, so no member has a managed body. TypeLibType 2 marks the
-    /// class as creatable. ClassInterface 0 means no class interface is generated, so callers reach
-    /// members through the implemented interfaces.
+    /// and routes every extern call to it, so no member has a managed body. FCanCreate marks the
+    /// class as creatable. ClassInterfaceType.None means no class interface is generated, so
+    /// callers reach members through the implemented interfaces.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("F315005F-2C6D-4630-B100-8F6EE502AF96")]
     public class PageSizeClass : VGCore.IVGPageSize, PageSize {
         

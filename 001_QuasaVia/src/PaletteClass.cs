@@ -6,8 +6,8 @@ namespace QuasaVia {
     /// Palette interface, since no class interface is generated.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("F3150061-2C6D-4630-B100-8F6EE502AF96")]
     public class PaletteClass : VGCore.IVGPalette, Palette {
         
@@ -116,12 +116,12 @@ namespace QuasaVia {
         public virtual extern void Save();
         
         /// <summary>
-        /// TypeLibFunc 64 marks this member hidden in the type library, so object browsers do not
+        /// FHidden marks this member hidden in the type library, so object browsers do not
         /// list it, though it stays callable.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.CompilerServices.SpecialName()]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [System.Runtime.InteropServices.DispIdAttribute(1610743824)]
         public virtual extern VGCore.cdrPaletteID get_PaletteID();
         

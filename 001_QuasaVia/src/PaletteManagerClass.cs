@@ -6,8 +6,8 @@ namespace QuasaVia {
     /// enumerator below.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("F3150062-2C6D-4630-B100-8F6EE502AF96")]
     public class PaletteManagerClass : VGCore.IVGPaletteManager, PaletteManager, System.Collections.IEnumerable {
         

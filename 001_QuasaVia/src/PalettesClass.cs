@@ -5,8 +5,8 @@ namespace QuasaVia {
     /// Creatable COM collection of palettes, enumerable through IEnumerable.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("F3150063-2C6D-4630-B100-8F6EE502AF96")]
     public class PalettesClass : VGCore.IVGPalettes, Palettes, System.Collections.IEnumerable {
         
@@ -61,12 +61,12 @@ namespace QuasaVia {
         public virtual extern VGCore.Palette Open([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string FileName);
         
         /// <summary>
-        /// Hidden in the type library by TypeLibFunc 64 but still callable. It takes a cdrPaletteID
+        /// Hidden in the type library by FHidden but still callable. It takes a cdrPaletteID
         /// rather than a file name.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(1610743814)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.Interface)]
         public virtual extern VGCore.Palette OpenFixed([System.Runtime.InteropServices.InAttribute()] VGCore.cdrPaletteID PaletteID);
         

@@ -5,11 +5,11 @@ namespace QuasaVia
     /// <summary>
     /// Runtime-callable wrapper for the import options coclass. ComImport with extern members means
     /// there are no managed bodies: every call goes through COM to the object registered under this
-    /// Guid. The TypeLibType value 2 is TypeLibTypeFlags.FCanCreate, so `new` on this class creates
+    /// Guid. TypeLibTypeFlags.FCanCreate marks it creatable, so `new` on this class creates
     /// the COM object. ClassInterfaceType.None means no class interface is generated, so callers
     /// reach members through the implemented interfaces.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("F3150085-2C6D-4630-B100-8F6EE502AF96")]
@@ -118,11 +118,11 @@ namespace QuasaVia
         public virtual extern void set_TextFormatting([System.Runtime.InteropServices.InAttribute()] VGCore.cdrImportTextFormatting pVal);
         
         /// <summary>
-        /// TypeLibFunc value 64 is TypeLibFuncFlags.FHidden. The TableOutline accessors are marked
-        /// hidden in the type library but can still be called.
+        /// With TypeLibFuncFlags.FHidden the TableOutline accessors are marked hidden in the type
+        /// library but can still be called.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610743834)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         public virtual extern VGCore.cdrImportTableOutline get_TableOutline();
         
         /// <summary>
@@ -130,7 +130,7 @@ namespace QuasaVia
         /// one property.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610743834)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         public virtual extern void set_TableOutline([System.Runtime.InteropServices.InAttribute()] VGCore.cdrImportTableOutline pVal);
         
         [System.Runtime.InteropServices.DispIdAttribute(1610743836)]

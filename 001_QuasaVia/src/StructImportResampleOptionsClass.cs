@@ -6,7 +6,7 @@ namespace QuasaVia
     /// Wrapper for the resample options coclass. It uses the same ComImport, creatable and
     /// no-class-interface rules as StructImportOptionsClass.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("F3150086-2C6D-4630-B100-8F6EE502AF96")]

@@ -6,7 +6,7 @@ namespace QuasaVia
     /// Wrapper for the open options coclass, which is separate from the import options. It carries
     /// only a code page and colour conversion settings, and follows the same creatable COM rules.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("F3150087-2C6D-4630-B100-8F6EE502AF96")]

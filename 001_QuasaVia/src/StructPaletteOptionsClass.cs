@@ -6,13 +6,13 @@ namespace QuasaVia
     /// <summary>
     /// Runtime-callable wrapper for the application's palette options coclass. Creating it with new
     /// creates the COM object named by this Guid, so the Guid must match the registered coclass.
-    /// TypeLibType 2 marks the class as creatable, and ClassInterface 0 means no class interface is
-    /// generated, so callers reach members only through the implemented interfaces.
+    /// FCanCreate marks the class as creatable, and ClassInterfaceType.None means no class
+    /// interface is generated, so callers reach members only through the implemented interfaces.
     /// </summary>
     [ComImport]
     [Guid("F3150088-2C6D-4630-B100-8F6EE502AF96")]
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     public class StructPaletteOptionsClass : VGCore.IVGStructPaletteOptions, StructPaletteOptions
     {
         /// <summary>

@@ -8,9 +8,9 @@ namespace QuasaVia
     /// is read-only from managed code.
     /// </summary>
     [ComImport]
-    [ClassInterface((short)0)]
+    [ClassInterface(ClassInterfaceType.None)]
     [Guid("F3150089-2C6D-4630-B100-8F6EE502AF96")]
-    [TypeLibType((short)2)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class StructPasteOptionsClass : VGCore.IVGStructPasteOptions, StructPasteOptions
     {
         /// <summary>

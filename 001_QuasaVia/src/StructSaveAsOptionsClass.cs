@@ -8,9 +8,9 @@ namespace QuasaVia
     /// from a call surfaces as a COMException rather than a return value.
     /// </summary>
     [ComImport]
-    [ClassInterface((short)0)]
+    [ClassInterface(ClassInterfaceType.None)]
     [Guid("F315008A-2C6D-4630-B100-8F6EE502AF96")]
-    [TypeLibType((short)2)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class StructSaveAsOptionsClass : VGCore.IVGStructSaveAsOptions, StructSaveAsOptions
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
@@ -34,19 +34,19 @@ namespace QuasaVia
         public virtual extern VGCore.cdrFileVersion get_Version();
 
         /// <summary>
-        /// TypeLibFunc 64 is the hidden flag. The property stays callable but is kept out of object
+        /// FHidden is the hidden flag. The property stays callable but is kept out of object
         /// browsers and IntelliSense built from the type library.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         [SpecialName]
         [DispId(1610743812)]
-        [TypeLibFunc((short)64)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void set_ThumbnailSize([In] VGCore.cdrThumbnailSize pVal);
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [SpecialName]
         [DispId(1610743812)]
-        [TypeLibFunc((short)64)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern VGCore.cdrThumbnailSize get_ThumbnailSize();
 
         [MethodImpl(MethodImplOptions.InternalCall)]

@@ -8,8 +8,8 @@ namespace QuasaVia
     /// range checking happens on the managed side.
     /// </summary>
     [ComImport]
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [Guid("F315008B-2C6D-4630-B100-8F6EE502AF96")]
     public class StructSpacePropertiesClass : VGCore.IVGStructSpaceProperties, StructSpaceProperties
     {

@@ -9,8 +9,8 @@ namespace QuasaVia
     /// </summary>
     [ComImport]
     [Guid("F315008D-2C6D-4630-B100-8F6EE502AF96")]
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     public class StyleCharacterClass : VGCore.IVGStyleCharacter, StyleCharacter
     {
         /// <summary>

@@ -42,7 +42,7 @@ namespace QuasaVia {
         [System.Runtime.InteropServices.DispIdAttribute(1610743811)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
-        public virtual extern VGCore.TextRange get_Range([System.Runtime.InteropServices.In()] int Index, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Optional()] [System.Runtime.InteropServices.DefaultParameterValue(((int)(1)))] int Count);
+        public virtual extern VGCore.TextRange get_Range([System.Runtime.InteropServices.In()] int Index, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Optional()] [System.Runtime.InteropServices.DefaultParameterValue(1)] int Count);
         
         /// <summary>
         /// This returns a single TextRange, not a collection of frames.

@@ -6,8 +6,8 @@ namespace VGCore
     /// IEnumerable sits next to IVGDocuments so foreach works over the document list.
     /// </summary>
     [Guid("FCFD0027-7C8C-4859-BDB7-06F555C4AAF0")]
-    [TypeLibType((short) 2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class DocumentsClass : Documents, IVGDocuments, System.Collections.IEnumerable
     {

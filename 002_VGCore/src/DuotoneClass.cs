@@ -4,14 +4,14 @@ namespace VGCore
 
     /// <summary>
     /// ComImport with this Guid binds the class to a COM coclass, and `new DuotoneClass()`
-    /// activates the object registered under that CLSID, so the Guid must not change. TypeLibType 2
-    /// marks the coclass creatable. ClassInterface 0 (None) means no class interface is generated,
+    /// activates the object registered under that CLSID, so the Guid must not change. FCanCreate
+    /// marks the coclass creatable. ClassInterfaceType.None means no class interface is generated,
     /// so calls go through the listed interfaces. The other wrappers declared with these four
     /// attributes follow the same pattern.
     /// </summary>
     [Guid("FCFD0028-7C8C-4859-BDB7-06F555C4AAF0")]
-    [TypeLibType((short) 2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class DuotoneClass : Duotone, IVGDuotone
     {

@@ -3,8 +3,8 @@ namespace VGCore
     using System.Runtime.InteropServices;
 
     [Guid("FCFD0033-7C8C-4859-BDB7-06F555C4AAF0")]
-    [TypeLibType((short) 2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class EffectEnvelopeClass : EffectEnvelope, IVGEffectEnvelope
     {
@@ -19,11 +19,11 @@ namespace VGCore
                         EffectEnvelope Source);
 
         /// <summary>
-        /// TypeLibFunc 64 is the hidden flag. Type-library browsers do not list CreateFrom, but it
+        /// FHidden is the hidden flag. Type-library browsers do not list CreateFrom, but it
         /// stays callable.
         /// </summary>
         [System.Runtime.InteropServices.DispId(1610743818)]
-        [System.Runtime.InteropServices.TypeLibFunc((short)(64))]
+        [System.Runtime.InteropServices.TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern bool CreateFrom(
                         [System.Runtime.InteropServices.In(), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] 
                         Shape Shape);

@@ -7,8 +7,8 @@ namespace VGCore
     /// foreach.
     /// </summary>
     [Guid("FCFD0038-7C8C-4859-BDB7-06F555C4AAF0")]
-    [TypeLibType((short) 2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class EffectsClass : Effects, IVGEffects, System.Collections.IEnumerable
     {

@@ -3,8 +3,8 @@ namespace VGCore
     using System.Runtime.InteropServices;
 
     [Guid("FCFD003C-7C8C-4859-BDB7-06F555C4AAF0")]
-    [TypeLibType((short) 2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComImport()]
     public class EllipseClass : Ellipse, IVGEllipse
     {

@@ -7,7 +7,7 @@ namespace VGCore
     /// The editor's COM object carries out every call. RunMacro passes Parameters in and out, so
     /// any values the macro writes into the array are copied back to the caller.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD0047-7C8C-4859-BDB7-06F555C4AAF0")]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD0047-7C8C-4859-BDB7-06F555C4AAF0")]
     public class GMSManagerClass : IVGGMSManager, GMSManager
     {
         // Methods

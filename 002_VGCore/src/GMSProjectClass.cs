@@ -6,7 +6,7 @@ namespace VGCore
     /// <summary>
     /// Name is the default member, so late-bound callers that give no member name get Name.
     /// </summary>
-    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD00BA-7C8C-4859-BDB7-06F555C4AAF0"), System.Reflection.DefaultMember("Name"), System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.ClassInterface((short) 0)]
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD00BA-7C8C-4859-BDB7-06F555C4AAF0"), System.Reflection.DefaultMember("Name"), System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None)]
     public class GMSProjectClass : IVGGMSProject, GMSProject
     {
         // Methods

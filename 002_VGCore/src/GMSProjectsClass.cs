@@ -7,7 +7,7 @@ namespace VGCore
     /// DispId -4 marks GetEnumerator as the COM new-enum member. The custom marshaler wraps the
     /// editor's enumerator so that foreach can walk the projects.
     /// </summary>
-    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD00BB-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.ClassInterface((short) 0)]
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD00BB-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None)]
     public class GMSProjectsClass : IVGGMSProjects, GMSProjects, System.Collections.IEnumerable
     {
         // Methods

@@ -7,7 +7,7 @@ namespace VGCore
     /// SetFrequency sets both axes in one call, so to keep one axis unchanged, pass its current
     /// value with the new one.
     /// </summary>
-    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.Guid("FCFD0048-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface((short) 0)]
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.Guid("FCFD0048-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None)]
     public class GridClass : IVGGrid, Grid
     {
         // Methods

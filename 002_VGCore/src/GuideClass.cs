@@ -6,7 +6,7 @@ namespace VGCore
     /// <summary>
     /// A guide can be read or set either as two points or as a point and an angle.
     /// </summary>
-    [System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.Guid("FCFD0049-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.TypeLibType((short) 2)]
+    [System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.Guid("FCFD0049-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class GuideClass : IVGGuide, Guide
     {
         // Methods

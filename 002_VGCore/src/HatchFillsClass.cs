@@ -7,7 +7,7 @@ namespace VGCore
     /// DispId -4 is the new-enum member, so foreach walks the hatch fills through the custom
     /// marshaler.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.Guid("FCFD004B-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ComImport]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.Guid("FCFD004B-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ComImport]
     public class HatchFillsClass : IVGHatchFills, HatchFills, System.Collections.IEnumerable
     {
         // Methods

@@ -6,7 +6,7 @@ namespace VGCore
     /// <summary>
     /// Find looks up a library by its name and returns it as HatchLibrary.
     /// </summary>
-    [System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD004C-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType((short) 2)]
+    [System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("FCFD004C-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class HatchLibrariesClass : IVGHatchLibraries, HatchLibraries, System.Collections.IEnumerable
     {
         // Methods

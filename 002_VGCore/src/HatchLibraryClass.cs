@@ -7,7 +7,7 @@ namespace VGCore
     /// Activate acts on this library object itself, for example one returned by
     /// HatchLibraries.Find.
     /// </summary>
-    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.Guid("FCFD004D-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType((short) 2)]
+    [System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.Guid("FCFD004D-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class HatchLibraryClass : IVGHatchLibrary, HatchLibrary
     {
         // Methods

@@ -6,7 +6,7 @@ namespace VGCore
     /// <summary>
     /// Delete, SetProperties and Reset each act on this single pattern.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.Guid("FCFD004E-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.ComImport]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.Guid("FCFD004E-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.ComImport]
     public class HatchPatternClass : IVGHatchPattern, HatchPattern
     {
         // Methods

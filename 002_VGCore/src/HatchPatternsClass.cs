@@ -7,7 +7,7 @@ namespace VGCore
     /// foreach runs through the editor's new-enum member (DispId -4) via the enumerator custom
     /// marshaler.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibType((short) 2), System.Runtime.InteropServices.Guid("FCFD004F-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface((short) 0), System.Runtime.InteropServices.ComImport]
+    [System.Runtime.InteropServices.TypeLibType(TypeLibTypeFlags.FCanCreate), System.Runtime.InteropServices.Guid("FCFD004F-7C8C-4859-BDB7-06F555C4AAF0"), System.Runtime.InteropServices.ClassInterface(ClassInterfaceType.None), System.Runtime.InteropServices.ComImport]
     public class HatchPatternsClass : IVGHatchPatterns, HatchPatterns, System.Collections.IEnumerable
     {
         // Methods

@@ -5,10 +5,10 @@ namespace VGCore
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// Flags 4160 mark a dual, dispatchable interface. Members follow the COM vtable order, so they
+    /// The flags mark a dual, dispatchable interface. Members follow the COM vtable order, so they
     /// must not be reordered or removed.
     /// </summary>
-    [ComImport, Guid("9CEE000A-42A0-5980-43A3-7AA71461482C"), TypeLibType((short) 4160)]
+    [ComImport, Guid("9CEE000A-42A0-5980-43A3-7AA71461482C"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface ICUIApplication
     {
         /// <summary>

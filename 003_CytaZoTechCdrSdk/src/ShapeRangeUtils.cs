@@ -1,4 +1,3 @@
-using System;
 using VGCore;
 
 namespace CytaZo.Tech.Cdr.Sdk {

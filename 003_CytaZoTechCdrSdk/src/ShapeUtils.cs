@@ -4,7 +4,7 @@ using VGCore;
 namespace CytaZo.Tech.Cdr.Sdk {
     public class ShapeUtils {
         /// <summary>
-        /// Dimensionens of the target shape will be adjusted to the width of the
+        /// Dimensions of the target shape will be adjusted to the width of the
         /// reference shape while maintaining the same aspect ratio.
         /// </summary>
         public static void AdjustToReferenceWidth(Shape targetShape, Shape referenceShape) {

@@ -130,7 +130,7 @@ Public Class QuasaVia
             Node.ProjectName = item.ProjectName
             Node.ProjectId = item.ProjectId
             Node.PictureNum = item.PictureNum
-            Node.Status = 10
+            Node.Status = RedisSendNode.StatusType.SerializeFail
             Node.Process = item.Process
             Node.Msg = "序列化数据错误!"
             Dim Msg As New RedisMsgNode
@@ -153,7 +153,7 @@ Public Class QuasaVia
     Public Sub DisposeRedisMsgNode2(node As PreviewRoomTypePanel)
         Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath
         Dim sendNode As New RedisSendNode
-        sendNode.Status = 2
+        sendNode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
         sendNode.PictureNum = node.picNum
         Dim Msg As New RedisMsgNode
         Msg.MsgType = 2
@@ -192,7 +192,7 @@ Public Class QuasaVia
             InpotMessage1("创建酒店标题文本")
             ' Status and Msg are set before each step, and the catch publishes whatever was set
             ' last. Each such pair is therefore the failure report for the step that follows it.
-            sendNode.Status = 7
+            sendNode.Status = RedisSendNode.StatusType.BuildImageFail
             sendNode.Msg = "创建酒店标题失败!!"
             Dim remark As String() = {"思源黑体", "48"}
             ' CreateTextImage2 returns Nothing when the size does not parse or the text cannot be
@@ -223,7 +223,7 @@ Public Class QuasaVia
             For Each roomNamestr In groupedPanels.Keys
                 ' 添加房间标题
                 InpotMessage1("创建房型标题文本")
-                sendNode.Status = 7
+                sendNode.Status = RedisSendNode.StatusType.BuildImageFail
                 sendNode.Msg = "创建酒店房型标题失败!!"
                 remark = {"思源黑体", "28"}
                 Dim shp2 As Shape = CreateTextImage2(LibDoc.ActiveLayer, roomNamestr, remark)
@@ -248,7 +248,7 @@ Public Class QuasaVia
                     ' cdr_filename comes from the message. The file must resolve inside the
                     ' picture root and exist; otherwise status 4 is published and the job ends.
                     If Not IsUnderFolder(g_PanelSelectionPicPath, PanelFilePath) OrElse File.Exists(PanelFilePath) = False Then
-                        sendNode.Status = 4
+                        sendNode.Status = RedisSendNode.StatusType.MaterialNotExist
                         sendNode.Msg = String.Format("文件{0}{1}{2}不存在!!", vbCrLf, PanelFilePath, vbCrLf)
                         RedisPublishMessage1(sendNode.PictureNum, JsonConvert.SerializeObject(Msg))
                         Dim log As LogNode
@@ -260,7 +260,7 @@ Public Class QuasaVia
                     End If
 
                     InpotMessage1("打开CDR文件")
-                    sendNode.Status = 7
+                    sendNode.Status = RedisSendNode.StatusType.BuildImageFail
                     sendNode.Msg = String.Format("拷贝文件{0}{1}{2}中的面板图像失败!!", vbCrLf, PanelFilePath, vbCrLf)
 
                     ' 打开cdr文件
@@ -284,7 +284,7 @@ Public Class QuasaVia
 
                         ' 添加面板名称
                         InpotMessage1("生成panel_list_name文本")
-                        sendNode.Status = 7
+                        sendNode.Status = RedisSendNode.StatusType.BuildImageFail
                         sendNode.Msg = String.Format("生成名称文本图像失败：{0} !!", p.panel_list_name)
                         remark = {"思源黑体", "24"}
                         Dim Nameshp As Shape = CreateTextImage2(LibDoc.ActiveLayer, "名称：" & p.panel_list_name, remark)
@@ -295,7 +295,7 @@ Public Class QuasaVia
                         Nameshp.LeftX = roomWidth
                         ' 添加位置
                         InpotMessage1("生成position文本")
-                        sendNode.Status = 7
+                        sendNode.Status = RedisSendNode.StatusType.BuildImageFail
                         sendNode.Msg = String.Format("生成位置文本图像失败：{0} !!", p.position)
                         Dim Positionshp As Shape = CreateTextImage2(LibDoc.ActiveLayer, "位置：" & p.position, remark)
                         t_top = Nameshp.CenterY - Nameshp.OriginalHeight / 2 - 10
@@ -303,7 +303,7 @@ Public Class QuasaVia
                         Positionshp.LeftX = roomWidth
                         ' 添加数量
                         InpotMessage1("生成carving_quantity文本")
-                        sendNode.Status = 7
+                        sendNode.Status = RedisSendNode.StatusType.BuildImageFail
                         sendNode.Msg = String.Format("生成数量文本图像失败：{0} !!", p.carving_quantity)
                         Dim carving_quantityshp As Shape = CreateTextImage2(LibDoc.ActiveLayer, "数量：" & p.carving_quantity, remark)
                         t_top = Positionshp.CenterY - Positionshp.OriginalHeight / 2 - 10
@@ -343,7 +343,7 @@ Public Class QuasaVia
                         roomWidth = roomWidth + Pictureshp.SizeWidth + 50.0F
                     Else
                         ' 如果 cdr 文件没有图像，则写入 Redis 错误并退出
-                        sendNode.Status = 4
+                        sendNode.Status = RedisSendNode.StatusType.MaterialNotExist
                         sendNode.Msg = String.Format("未找到文件{0}{1}{2}中的图像!!", vbCrLf, PanelFilePath, vbCrLf)
                         RedisPublishMessage1(sendNode.PictureNum, JsonConvert.SerializeObject(Msg))
                         Dim log As LogNode
@@ -368,7 +368,7 @@ Public Class QuasaVia
             ' 保存cdr文件
             InpotMessage1("8、文档保存")
 
-            sendNode.Status = 8
+            sendNode.Status = RedisSendNode.StatusType.SaveFileFail
             sendNode.Msg = "生成文件失败 !!"
 
             Dim outputDirectory As String = String.Format("{0}\{1}\{2:yyyyMMdd}", g_PanelSelectionPicPath, hotelName, Now)
@@ -394,7 +394,7 @@ Public Class QuasaVia
             InpotMessage1("关闭文档")
             ' 关闭文档
             LibDoc.Close()
-            sendNode.Status = 1
+            sendNode.Status = RedisSendNode.StatusType.Success
             sendNode.Msg = "Ok"
             ' The root plus its separator is stripped, so the reported path is relative:
             ' hotel\yyyyMMdd\picNum.cdr.
@@ -430,11 +430,11 @@ Public Class QuasaVia
         sendnode.ProjectName = node.ProjectName
         sendnode.ProjectId = node.ProjectId
         sendnode.PictureNum = node.PictureNum
-        sendnode.Status = 2
+        sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
         sendnode.Process = node.Process
         sendnode.Guid = node.Guid
         If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-            sendnode.Status = 2
+            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
             sendnode.Msg = "素材库不存在!"
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
             Dim log As LogNode
@@ -462,7 +462,7 @@ Public Class QuasaVia
             Dim layer As Layer = page.Layers(CInt(pageInfo(1)))
             Dim shape As Shape = layer.Shapes(CInt(pageInfo(2)))
             If IsNothing(shape) OrElse node.TemplateName.Trim.Equals(shape.Name.Trim) = False Then
-                sendnode.Status = 3
+                sendnode.Status = RedisSendNode.StatusType.TemplateNotExist
                 sendnode.Msg = "未找到模板信息！！"
                 RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                 Dim log As LogNode
@@ -479,9 +479,9 @@ Public Class QuasaVia
             Dim ShapeStr As String()
             For Each p In node.PatternList
                 ShapeStr = p.ShapeNumber.Split("_")
-                sendnode.Status = 5
+                sendnode.Status = RedisSendNode.StatusType.MaterialPositionNotExist
                 Dim PatternSlot As Shape = shape.Shapes(CInt(p.IndexNumber))
-                sendnode.Status = 4
+                sendnode.Status = RedisSendNode.StatusType.MaterialNotExist
 
                 patternPage = G_LibDoc.Pages(ShapeStr(0))
                 patternLayer = patternPage.Layers(CInt(ShapeStr(1)))
@@ -518,7 +518,7 @@ Public Class QuasaVia
             Next
             '执行图形组合
 
-            sendnode.Status = 7
+            sendnode.Status = RedisSendNode.StatusType.BuildImageFail
             ' Setting Selected adds to the current selection, so ActiveSelectionRange below holds
             ' the template and every placed shape.
             shape.Selected = True
@@ -539,7 +539,7 @@ Public Class QuasaVia
             shape.Name = node.TemplateName
             page = G_LibDoc.Pages(pageInfo(0))
             SetIconToCentered(page, shape)
-            sendnode.Status = 8
+            sendnode.Status = RedisSendNode.StatusType.SaveFileFail
             shape.Selected = True
             ' Process 0 exports a PNG and 1 saves a CDR. Any other value closes the library and
             ' reports status 9.
@@ -560,25 +560,25 @@ Public Class QuasaVia
                     G_LibDoc.SaveAs(TargetPath, Options)
                 Case Else
                     G_LibDoc.Close()
-                    sendnode.Status = 9
+                    sendnode.Status = RedisSendNode.StatusType.UnknownFail
                     sendnode.Msg = "位置操作!!"
                     RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                     Return False
             End Select
             G_LibDoc.Close()
-            sendnode.Status = 1
+            sendnode.Status = RedisSendNode.StatusType.Success
             sendnode.Msg = "Ok"
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
             Return True
         Catch ex As Exception
             Select Case sendnode.Status
-                Case 5
+                Case RedisSendNode.StatusType.MaterialPositionNotExist
                     sendnode.Msg = "素材位置不存在!!"
-                Case 4
+                Case RedisSendNode.StatusType.MaterialNotExist
                     sendnode.Msg = "素材不存在!!"
-                Case 7
+                Case RedisSendNode.StatusType.BuildImageFail
                     sendnode.Msg = "生成图像失败!!"
-                Case 8
+                Case RedisSendNode.StatusType.SaveFileFail
                     sendnode.Msg = "保存文件失败!!"
             End Select
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
@@ -604,13 +604,13 @@ Public Class QuasaVia
         sendnode.ProjectName = node.ProjectName
         sendnode.ProjectId = node.ProjectId
         sendnode.PictureNum = node.PictureNum
-        sendnode.Status = 2
+        sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
         sendnode.Process = node.Process
         sendnode.Guid = node.Guid
         ' This root also ends with a separator, so TargetPath becomes root\project\yyyyMMdd.
         Dim g_PanelSelectionPicPath = My.Settings.g_PanelSelectionPicPath & "\"
         If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-            sendnode.Status = 2
+            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
             sendnode.Msg = "素材库不存在!"
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
             Dim log As LogNode
@@ -643,7 +643,7 @@ Public Class QuasaVia
             Dim layer As Layer = page.Layers(CInt(pageInfo(1)))
             Dim shape As Shape = layer.Shapes(CInt(pageInfo(2)))
             If IsNothing(shape) OrElse node.TemplateName.Trim.Equals(shape.Name.Trim) = False Then
-                sendnode.Status = 3
+                sendnode.Status = RedisSendNode.StatusType.TemplateNotExist
                 sendnode.Msg = "未找到模板信息！！"
                 RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                 Dim log As LogNode
@@ -665,9 +665,9 @@ Public Class QuasaVia
             Dim ShapeStr As String()
             For Each p In node.PatternList
                 ShapeStr = p.ShapeNumber.Split("_")
-                sendnode.Status = 5
+                sendnode.Status = RedisSendNode.StatusType.MaterialPositionNotExist
                 Dim PatternSlot As Shape = mshape.Shapes(CInt(p.IndexNumber))
-                sendnode.Status = 4
+                sendnode.Status = RedisSendNode.StatusType.MaterialNotExist
 
                 page = G_LibDoc.Pages(ShapeStr(0))
                 layer = page.Layers(CInt(ShapeStr(1)))
@@ -686,7 +686,7 @@ Public Class QuasaVia
                             Dim MaterialSlot As Shape = PatternShape.Shapes(CInt(location.IndexNumber))
                             Dim txtshap As Shape = CreateTextImage(TempLayer, location.ShapeNumber, remark)
                             If IsNothing(txtshap) Then
-                                sendnode.Status = 2
+                                sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                                 sendnode.Msg = "生成文本图像失败!"
                                 RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                                 Dim log As LogNode
@@ -712,7 +712,7 @@ Public Class QuasaVia
                                 End If
                             End If
                         Else
-                            sendnode.Status = 2
+                            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                             sendnode.Msg = "生成文本图像失败!"
                             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                             Dim log As LogNode
@@ -738,7 +738,7 @@ Public Class QuasaVia
             Next
             '执行图形组合
             Dim dx As Double, dy As Double
-            sendnode.Status = 7
+            sendnode.Status = RedisSendNode.StatusType.BuildImageFail
             ' All patterns are moved before any material. Material slots are children of the
             ' patterns and travel with them.
             For Each p In slotList
@@ -776,7 +776,7 @@ Public Class QuasaVia
             shape = TempLayer.Shapes.All.Group()
             shape.Name = node.TemplateName
 
-            sendnode.Status = 8
+            sendnode.Status = RedisSendNode.StatusType.SaveFileFail
             shape.Selected = True
             SetIconToCentered(TempPage, shape)
             Select Case node.Process
@@ -801,7 +801,7 @@ Public Class QuasaVia
                     APP.Optimization = False
                     TempDoc.Close()
                     G_LibDoc.Close()
-                    sendnode.Status = 9
+                    sendnode.Status = RedisSendNode.StatusType.UnknownFail
                     sendnode.Msg = "位置操作!!"
                     RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
                     Return False
@@ -811,7 +811,7 @@ Public Class QuasaVia
             APP.Refresh()
             TempDoc.Close()
             G_LibDoc.Close()
-            sendnode.Status = 1
+            sendnode.Status = RedisSendNode.StatusType.Success
             sendnode.Msg = "Ok"
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
             Return True
@@ -820,13 +820,13 @@ Public Class QuasaVia
             APP.Optimization = False
             APP.Refresh()
             Select Case sendnode.Status
-                Case 5
+                Case RedisSendNode.StatusType.MaterialPositionNotExist
                     sendnode.Msg = "素材位置不存在!!"
-                Case 4
+                Case RedisSendNode.StatusType.MaterialNotExist
                     sendnode.Msg = "素材不存在!!"
-                Case 7
+                Case RedisSendNode.StatusType.BuildImageFail
                     sendnode.Msg = "生成图像失败!!"
-                Case 8
+                Case RedisSendNode.StatusType.SaveFileFail
                     sendnode.Msg = "保存文件失败!!"
             End Select
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(sendnode))
@@ -875,7 +875,7 @@ Public Class QuasaVia
         sendnode.ProjectName = node.ProjectName
         sendnode.ProjectId = node.ProjectId
         sendnode.PictureNum = node.PictureNum
-        sendnode.Status = 2
+        sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
         sendnode.Process = node.Process
         sendnode.Guid = node.Guid
         Dim Msg As New RedisMsgNode
@@ -889,7 +889,7 @@ Public Class QuasaVia
         ' Names from the message are joined to M_MaterialPath and must resolve inside it. The same
         ' check repeats for the logo, every pattern file and every material file.
         If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-            sendnode.Status = 2
+            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
             sendnode.Msg = "模版素材库不存在!"
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
             Dim log As LogNode
@@ -934,7 +934,7 @@ Public Class QuasaVia
             ' The name check guards against an index that now points at a different shape in the
             ' library.
             If IsNothing(shape) OrElse node.TemplateName.Trim.Equals(shape.Name.Trim) = False Then
-                sendnode.Status = 3
+                sendnode.Status = RedisSendNode.StatusType.TemplateNotExist
                 sendnode.Msg = "未找到模板信息！！"
                 RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                 Dim log As LogNode
@@ -957,7 +957,7 @@ Public Class QuasaVia
             If String.IsNullOrEmpty(node.LogoPosition) = False Then
                 TemplatePath = M_MaterialPath & node.LogoFileName
                 If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-                    sendnode.Status = 2
+                    sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                     sendnode.Msg = "Logo素材库不存在!"
                     RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                     Dim log As LogNode
@@ -1003,7 +1003,7 @@ Public Class QuasaVia
             For Each p In node.PatternList
                 TemplatePath = M_MaterialPath & p.FileName
                 If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-                    sendnode.Status = 2
+                    sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                     sendnode.Msg = "单体素材库不存在!"
                     RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                     Dim log As LogNode
@@ -1020,9 +1020,9 @@ Public Class QuasaVia
                 Dim ShapeStr As String() = p.ShapeNumber.Split("_")
                 ' Status 5 is set while reading the slot from the template and 4 while reading the
                 ' library shape. This lets the catch tell a missing slot from a missing material.
-                sendnode.Status = 5
+                sendnode.Status = RedisSendNode.StatusType.MaterialPositionNotExist
                 Dim PatternSlot As Shape = mshape.Shapes(CInt(p.IndexNumber))
-                sendnode.Status = 4
+                sendnode.Status = RedisSendNode.StatusType.MaterialNotExist
                 page = G_LibDoc.Pages(ShapeStr(0))
                 layer = page.Layers(CInt(ShapeStr(1)))
                 Dim PatternShape As Shape = layer.Shapes(CInt(ShapeStr(2)))
@@ -1044,7 +1044,7 @@ Public Class QuasaVia
                         Dim MaterialSlot As Shape = PatternShape.Shapes(CInt(location.IndexNumber))
                         Dim txtshap As Shape = CreateTextImage1(TempLayer, location.ShapeNumber, location)
                         If IsNothing(txtshap) Then
-                            sendnode.Status = 2
+                            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                             sendnode.Msg = "生成文本图像失败!"
                             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                             Dim log As LogNode
@@ -1073,7 +1073,7 @@ Public Class QuasaVia
                         TemplatePath = M_MaterialPath & location.FileName
                         InpotMessage1($"开始检测素材库文件是否存在:{TemplatePath} ")
                         If Not IsUnderFolder(M_MaterialPath, TemplatePath) OrElse File.Exists(TemplatePath) = False Then
-                            sendnode.Status = 2
+                            sendnode.Status = RedisSendNode.StatusType.MaterialLibraryNotExist
                             sendnode.Msg = "图标素材库不存在!"
                             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                             Dim log As LogNode
@@ -1165,7 +1165,7 @@ Public Class QuasaVia
                 ' Cleared here, so line numbers group texts only within one pattern.
                 TxtList.Clear
             Next
-            sendnode.Status = 7
+            sendnode.Status = RedisSendNode.StatusType.BuildImageFail
             InpotMessage1($"开始删除单体槽位")
             ' Pattern and logo slots are removed only now, after every pattern has been centred on
             ' its slot. Earlier deletion would lose the positions the later moves read.
@@ -1179,7 +1179,7 @@ Public Class QuasaVia
             ' after the template.
             shape = TempLayer.Shapes.All.Group()
             shape.Name = node.TemplateName
-            sendnode.Status = 8
+            sendnode.Status = RedisSendNode.StatusType.SaveFileFail
             ' cdrSelection exports only what is selected, so the group is selected before the
             ' export.
             shape.Selected = True
@@ -1249,7 +1249,7 @@ Public Class QuasaVia
                 Case Else
                     TempDoc.Close()
                     G_LibDoc.Close()
-                    sendnode.Status = 9
+                    sendnode.Status = RedisSendNode.StatusType.UnknownFail
                     sendnode.Msg = "位置操作!!"
                     RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
                     Return False
@@ -1257,7 +1257,7 @@ Public Class QuasaVia
             InpotMessage1("16、保存图像成文件完成")
             G_LibDoc.Close()
             TempDoc.Close()
-            sendnode.Status = 1
+            sendnode.Status = RedisSendNode.StatusType.Success
             sendnode.Msg = "Ok"
             InpotMessage1("17、关闭素材库和目标文件")
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))
@@ -1271,13 +1271,13 @@ Public Class QuasaVia
             ' failed, 8 saving failed. Any other status keeps Msg as it was, so a failure while
             ' opening documents publishes status 2 with no new text.
             Select Case sendnode.Status
-                Case 5
+                Case RedisSendNode.StatusType.MaterialPositionNotExist
                     sendnode.Msg = "素材位置不存在!!"
-                Case 4
+                Case RedisSendNode.StatusType.MaterialNotExist
                     sendnode.Msg = "素材不存在!!"
-                Case 7
+                Case RedisSendNode.StatusType.BuildImageFail
                     sendnode.Msg = "生成图像失败!!"
-                Case 8
+                Case RedisSendNode.StatusType.SaveFileFail
                     sendnode.Msg = "保存文件失败!!"
             End Select
             RedisPublishMessage1(sendnode.PictureNum, JsonConvert.SerializeObject(Msg))

@@ -27,7 +27,7 @@ Public Class QuasaVia
     ''' </summary>
     Dim M_TplPath As String
     Public G_RedisSub As RedisSubscriber
-    Public G_Redislish As RedisSubscriber
+    Public G_RedisPub As RedisSubscriber
     Public G_Publish As String = ""
     Public G_Subscribe As String = ""
     Public G_OldSubscribe As String = ""
@@ -50,7 +50,7 @@ Public Class QuasaVia
     ''' made last, after the application object, G_Log and the channel names from settings. No
     ''' message can therefore be handled before those are ready.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub QuasaVia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Text = "QuasaVia_" & System.Windows.Forms.Application.ProductVersion
         M_RedisQueue = Queue.Synchronized(New Queue)
         M_EventThread = New Threading.Thread(AddressOf EventThread)
@@ -1562,11 +1562,11 @@ Public Class QuasaVia
     Public Sub initRedisPublisher()
         ' Any open publisher connection is closed before a new one is made, so reconnecting never
         ' leaves two open.
-        If Not IsNothing(G_Redislish) AndAlso G_Redislish.IsConnected() = True Then
-            G_Redislish.CloseConnection()
+        If Not IsNothing(G_RedisPub) AndAlso G_RedisPub.IsConnected() = True Then
+            G_RedisPub.CloseConnection()
         End If
         Try
-            G_Redislish = New RedisSubscriber(M_Redisip, M_Redisport, M_Redispassword)
+            G_RedisPub = New RedisSubscriber(M_Redisip, M_Redisport, M_Redispassword)
         Catch ex As Exception
             MsgBox($"redis发布初始化失败:{ex.Message}", MsgBoxStyle.OkOnly, Nothing)
         End Try
@@ -1584,9 +1584,9 @@ Public Class QuasaVia
             MsgBox("未输入发布内容", MsgBoxStyle.OkOnly, Nothing)
             Exit Sub
         End If
-        If G_Redislish.IsConnected() = True Then
+        If G_RedisPub.IsConnected() = True Then
             Try
-                G_Redislish.PublishMessage(G_Publish, message)
+                G_RedisPub.PublishMessage(G_Publish, message)
                 Dim log As LogNode
                 log = New LogNode($"Redis:{G_Publish}: {message}", 1, 4)
                 G_Log.AddLogNode(log)
@@ -1745,8 +1745,8 @@ Public Class QuasaVia
             G_RedisSub.UnsubscribeFromChannel(G_Subscribe)
             G_RedisSub.CloseConnection()
         End If
-        If Not IsNothing(G_Redislish) AndAlso G_Redislish.IsConnected() = True Then
-            G_Redislish.CloseConnection()
+        If Not IsNothing(G_RedisPub) AndAlso G_RedisPub.IsConnected() = True Then
+            G_RedisPub.CloseConnection()
         End If
     End Sub
     '上传素材库

@@ -10,7 +10,7 @@ Public Class StartTests
             Assert.InRange(form.ToolStripTextBox1.Width, 100, Integer.MaxValue)
             Assert.InRange(form.ToolStripTextBox2.Width, 100, Integer.MaxValue)
             Assert.True(WaitFor(Function() SubscriberCount(channel) = 1))
-            Assert.True(form.G_Redislish.IsConnected())
+            Assert.True(form.G_RedisPub.IsConnected())
         Finally
             form.Close()
         End Try

@@ -65,7 +65,7 @@ Public Class ToolbarTests
         Assert.True(WaitFor(Function() SubscriberCount(channel) = 1))
         form.Close()
         Assert.True(WaitFor(Function() SubscriberCount(channel) = 0 AndAlso Not form.M_EventThread.IsAlive))
-        Assert.False(form.G_Redislish.IsConnected())
+        Assert.False(form.G_RedisPub.IsConnected())
 
         Dim again As New Global.QuasaVia.QuasaVia()
         again.Show()

@@ -423,7 +423,6 @@ Public Class QuasaVia
     ''' and materials all come from the one library named in MaterialLibraryName.
     ''' </summary>
     Public Function HandleNodeInformation1(node As RedisInfoNode) As Boolean
-        Dim stime As Date = Now
         Dim TemplatePath As String = M_MaterialPath & node.MaterialLibraryName
         Dim sendnode As New RedisSendNode
         sendnode.User = node.User
@@ -489,8 +488,6 @@ Public Class QuasaVia
                 ' 计算并移动图像到指定位置
                 Dim dx As Double = PatternSlot.CenterX - PatternShape.CenterX
                 Dim dy As Double = PatternSlot.CenterY - PatternShape.CenterY
-                Dim LeftX As Double = PatternSlot.LeftX
-                Dim TopY As Double = PatternSlot.TopY
                 ' Moving by the centre difference puts the pattern's centre on the slot's centre.
                 ' Example: slot centre (100, 50) and pattern centre (20, 10) give a move of (80,
                 ' 40).
@@ -510,8 +507,6 @@ Public Class QuasaVia
                     ' 计算并移动 Mnumber 到 MaterialSlot 的位置
                     dx = MaterialSlot.CenterX - Mnumber.CenterX
                     dy = MaterialSlot.CenterY - Mnumber.CenterY
-                    LeftX = MaterialSlot.LeftX
-                    TopY = MaterialSlot.TopY
                     Mnumber.Move(dx, dy)
                     materialList.Add((Mnumber, MaterialSlot))
                 Next
@@ -597,7 +592,6 @@ Public Class QuasaVia
     ''' Alignment groups span all patterns.
     ''' </summary>
     Public Function HandleNodeInformation2(node As RedisInfoNode) As Boolean
-        Dim stime As Date = Now
         Dim TemplatePath As String = M_MaterialPath & node.MaterialLibraryName
         Dim sendnode As New RedisSendNode
         sendnode.User = node.User
@@ -868,7 +862,6 @@ Public Class QuasaVia
     ''' </summary>
     Public Function HandleNodeInformation3(node As RedisInfoNode) As Boolean
         InpotMessage1("1、开始生成文件")
-        Dim stime As Date = Now
         Dim TemplatePath As String = M_MaterialPath & node.MaterialLibraryName
         Dim sendnode As New RedisSendNode
         sendnode.User = node.User
@@ -1034,7 +1027,7 @@ Public Class QuasaVia
                 PatternShape.Name = PatternShape.Name & "_" & p.IndexNumber
                 InpotMessage1($"拷贝单体:{PatternShape.Name}  到目标文件")
                 slotList.Add((PatternShape, PatternSlot))
-                Dim dx As Double, dy As Double, LeftX As Double, TopY As Double
+                Dim dx As Double, dy As Double
                 ' 遍历每个 LocationList 项，处理图标，字体，logo
                 For Each location As LocationList In p.LocationList
                     ' 判断是创建字体还是导入素材
@@ -1104,9 +1097,6 @@ Public Class QuasaVia
                         Dim Colorrgb = HexToRgb(location.ShapeColor)
                         ' An empty or unreadable ShapeColor yields white through HexToRgb.
                         tempColorUI.RGBAssign(Colorrgb.Item1, Colorrgb.Item2, Colorrgb.Item3)
-                        ' 保存原始颜色
-                        Dim objectOldColor As VGCore.IVGColor
-                        objectOldColor = Mnumber.Fill.UniformColor()
                         ' 设置目标颜色
                         Mnumber.Fill.ApplyUniformFill(tempColorUI)
 
@@ -1214,7 +1204,6 @@ Public Class QuasaVia
                     ' reports this PLT path, not the CDR one.
                     TargetPath = TargetPath.Replace(".cdr", ".plt")
                     ' 导出前设置 Export options
-                    Dim Preunit As cdrUnit = TempDoc.Unit
                     ' The unit is set to millimetres so that GetSize reads mm.
                     TempDoc.Unit = cdrUnit.cdrMillimeter
                     Dim w As Double = Format(shape.SizeWidth, "0.000")
@@ -1447,11 +1436,8 @@ Public Class QuasaVia
     End Function
     Public Sub SetIconToCentered(page As Page, nshape As Shape)
         ' 获取页面中心点
-        Dim cX As Double = page.SizeWidth
-        Dim cY As Double = page.SizeHeight
-
-        Dim CenterX As Double = cX / 2
-        Dim CenterY As Double = cY / 2
+        Dim CenterX As Double = page.SizeWidth / 2
+        Dim CenterY As Double = page.SizeHeight / 2
         nshape.SetPosition(CenterX - nshape.SizeWidth / 2, CenterY - nshape.SizeHeight / 2)
 
     End Sub
@@ -1482,8 +1468,6 @@ Public Class QuasaVia
             If shapeB Is Nothing Then Return True
             Dim dx As Double = shapeA.CenterX - shapeB.CenterX
             Dim dy As Double = shapeA.CenterY - shapeB.CenterY
-            Dim LeftX As Double = shapeA.LeftX
-            Dim TopY As Double = shapeA.TopY
             shapeB.Move(dx, dy)
             shapeA.Delete()
             Return True
@@ -1553,7 +1537,6 @@ Public Class QuasaVia
         My.Settings.TWide = Me.Width
         My.Settings.G_Subscribe = G_Subscribe
         My.Settings.G_Publish = G_Publish
-        Dim savetbl_datatype As New Dictionary(Of Integer, (String, String, String))
         My.Settings.Save()
     End Sub
 
@@ -1721,7 +1704,6 @@ Public Class QuasaVia
     '清空log
     Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         RichTextBox1.Clear()
-        Dim root As New Dictionary(Of String, String)()
     End Sub
 
     Private Sub QuasaVia_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
@@ -2136,15 +2118,12 @@ Public Class QuasaVia
     End Sub
     '根据图像设置预览图
     Private Function SetImageStyle(Shape As Shape, isTransparent As Boolean, Transparentcolor As Color) As Object
-        Dim Alpha As Integer
         Dim Oldcolor1 As Color = New Color()
         Dim objectOldColor As Color = New Color()
 
         If isTransparent Then
-            Alpha = 100 ' 设置为透明
             Oldcolor1.RGBAssign(102, 102, 102)
         Else
-            Alpha = 0 ' 设置为不透明
             Oldcolor1.RGBAssign(255, 255, 255)
         End If
         Dim Red As Integer

@@ -23,8 +23,7 @@ Public Class RedisSubscriber
     ' 发布消息
     Public Function PublishMessage(ByVal channelName As String, ByVal message As String) As Long
         ' Returns the number of clients that received the message. 0 means nobody was subscribed.
-        Dim result As Long = subscriber.Publish(channelName, message)
-        Return result
+        Return subscriber.Publish(channelName, message)
     End Function
 
 

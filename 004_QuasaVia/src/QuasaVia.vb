@@ -2,10 +2,8 @@ Imports System.Threading
 Imports StackExchange.Redis
 Imports Newtonsoft.Json ' 引用 Json.NET 库
 Imports MySql.Data.MySqlClient
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Drawing
-Imports System.Security.Cryptography
 
 ''' <summary>
 ''' Form hosting the service. It subscribes to a Redis channel for jobs and runs them on one worker
